@@ -250,6 +250,7 @@ Module DatanormLangtext
                 End If
 
                 sTeil = ""
+                sLangtext = ""
                 sLn = strLeft(sLine, 1)
                 ' Drops the code letter and its "|".
                 sLine = Mid(sLine, 3)
