@@ -43,6 +43,126 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("")> _
+        Public Property Server() As String
+            Get
+                Return CType(Me("Server"), String)
+            End Get
+            Set(value As String)
+                Me("Server") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("3306")> _
+        Public Property Port() As String
+            Get
+                Return CType(Me("Port"), String)
+            End Get
+            Set(value As String)
+                Me("Port") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("")> _
+        Public Property User() As String
+            Get
+                Return CType(Me("User"), String)
+            End Get
+            Set(value As String)
+                Me("User") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("")> _
+        Public Property PW() As String
+            Get
+                Return CType(Me("PW"), String)
+            End Get
+            Set(value As String)
+                Me("PW") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("")> _
+        Public Property MySQL_DB() As String
+            Get
+                Return CType(Me("MySQL_DB"), String)
+            End Get
+            Set(value As String)
+                Me("MySQL_DB") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("0")> _
+        Public Property DB_Auswahl() As Integer
+            Get
+                Return CType(Me("DB_Auswahl"), Integer)
+            End Get
+            Set(value As Integer)
+                Me("DB_Auswahl") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("")> _
+        Public Property MaterialMDB_Path() As String
+            Get
+                Return CType(Me("MaterialMDB_Path"), String)
+            End Get
+            Set(value As String)
+                Me("MaterialMDB_Path") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("")> _
+        Public Property SQLite_Path() As String
+            Get
+                Return CType(Me("SQLite_Path"), String)
+            End Get
+            Set(value As String)
+                Me("SQLite_Path") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("")> _
+        Public Property TransferUser() As String
+            Get
+                Return CType(Me("TransferUser"), String)
+            End Get
+            Set(value As String)
+                Me("TransferUser") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("")> _
+        Public Property TransferPW() As String
+            Get
+                Return CType(Me("TransferPW"), String)
+            End Get
+            Set(value As String)
+                Me("TransferPW") = value
+            End Set
+        End Property
     End Class
 End Namespace
 

@@ -1,6 +1,3 @@
-Imports Material_SQLite_Export
-Imports Xunit
-
 Public Class DatanormLangtextTests
 
     Private Shared Function LangtextTable(ParamArray Texts() As String) As DataTable
