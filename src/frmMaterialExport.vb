@@ -76,6 +76,30 @@ Public Class frmMaterialExport
         End Try
     End Function
 
+    Private Sub btnUpload_Click(sender As Object, e As EventArgs) Handles btnUpload.Click
+        SaveSettings()
+        Upload()
+    End Sub
+
+    ''' <summary>
+    ''' Sends the SQLite file to the transfer server of the app.config endpoint; a failure is
+    ''' logged and shown in the status label.
+    ''' </summary>
+    Private Sub Upload()
+        Dim s As My.MySettings = My.Settings
+        Try
+            Dim client As New TransferService.TransferServiceClient()
+            Using file As IO.FileStream = IO.File.OpenRead(s.SQLite_Path)
+                client.UploadFile("", IO.Path.GetFileName(s.SQLite_Path), "", file.Length, "", s.TransferPW, s.TransferUser, file)
+            End Using
+            client.Close()
+            lblStatus.Text = IO.Path.GetFileName(s.SQLite_Path) & " hochgeladen"
+        Catch ex As Exception
+            WriteErrorLog(ex.Message & " " & ex.StackTrace)
+            lblStatus.Text = "Fehler beim Hochladen: " & ex.Message
+        End Try
+    End Sub
+
     ''' <summary>
     ''' Reads a whole table from the material database chosen by DB_Auswahl (0 MySQL, 1 Access).
     ''' </summary>
