@@ -37,10 +37,10 @@ Public Class frmMaterialExport
 
     ''' <summary>
     ''' Writes every article with its built long text into a new SQLite file at SQLite_Path, in one
-    ''' transaction. Returns the number of exported articles; a failure is logged, shown in the
-    ''' status label and returns 0.
+    ''' transaction; the status label shows the number of articles. A failure is logged and shown
+    ''' there instead.
     ''' </summary>
-    Private Function Export() As Integer
+    Private Sub Export()
         Dim s As My.MySettings = My.Settings
         Try
             Dim dt_Artikel As DataTable = ReadMaterialTable("SELECT * FROM Artikel")
@@ -68,13 +68,11 @@ Public Class frmMaterialExport
             End Using
 
             lblStatus.Text = dt_Artikel.Rows.Count & " Artikel exportiert nach " & s.SQLite_Path
-            Return dt_Artikel.Rows.Count
         Catch ex As Exception
             WriteErrorLog(ex.Message & " " & ex.StackTrace)
             lblStatus.Text = "Fehler beim Export: " & ex.Message
-            Return 0
         End Try
-    End Function
+    End Sub
 
     Private Sub btnUpload_Click(sender As Object, e As EventArgs) Handles btnUpload.Click
         SaveSettings()

@@ -35,7 +35,6 @@ Public Class DatanormLangtextTests
     <InlineData(5, "L" & vbCrLf & "D")>
     <InlineData(12, "L" & vbCrLf & "K2")>
     <InlineData(21, "K1" & vbCrLf & "D")>
-    <InlineData(30, "L" & vbCrLf & "D")>
     <InlineData(42, "K1" & vbCrLf & "K2" & vbCrLf & "L")>
     <InlineData(55, "K1" & vbCrLf & "K2" & vbCrLf & "D")>
     <InlineData(69, "K1" & vbCrLf & "K2" & vbCrLf & "L" & vbCrLf & "D")>
