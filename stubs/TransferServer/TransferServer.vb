@@ -206,7 +206,7 @@ Public Class TransferServer
     Public Function SetFirmaDokumentAbgeholtOK(request As DokumentRequest) As DokumentResponse Implements ITransferServer.SetFirmaDokumentAbgeholtOK
         Log("SetFirmaDokumentAbgeholtOK", request.FirmaNr & "/" & request.AuftragNr & "/" & request.DateiNr)
         Dim d As Eintrag = Suche(Dokumente, request.FirmaNr, request.AuftragNr, request.DateiNr)
-        If d IsNot Nothing AndAlso Not String.IsNullOrEmpty(request.FirmaNr) Then d.Abgeholt = True
+        If d IsNot Nothing Then d.Abgeholt = True
         Return Antwort(request.FirmaNr, d)
     End Function
 
