@@ -314,8 +314,8 @@ Module DatanormLangtext
 
     ''' <summary>
     ''' Fills each run of mark characters in sText with the next token from sEinf, padded with
-    ''' spaces or cut to the run's width so the text keeps its length. Example: "L=$$$ mm" with
-    ''' "12$" gives "L=12  mm".
+    ''' spaces or cut to the run's width so the text keeps its length; when the tokens run out, the
+    ''' remaining runs stay as they are. Example: "L=$$$ mm" with "12$" gives "L=12  mm".
     ''' </summary>
     Function af_MergeText(sText As String, sEinf As String, sMark As String)
         Dim sT As String = sText
@@ -340,6 +340,7 @@ Module DatanormLangtext
                 Loop While Mid(sT, l1, 1) = sMark
                 l2 = l1 - p                                 '// Variable aus Text ausschneiden
                 n = af_NextToken(sEinf, sMark)              '// Text für die nächste Variable
+                If n = vbNullChar Then Exit Do
                 If Len(n) < l2 Then
                     'bündig links
                     n = n & Space(l2 - Len(n))              '// Platz an die Variable anpassen

@@ -47,6 +47,7 @@ Public Class DatanormLangtextTests
     Public Sub af_MergeText_PadsAndCutsEachFieldToItsWidth()
         Assert.Equal("L=12  mm", DatanormLangtext.af_MergeText("L=$$$ mm", "12$", "$"))
         Assert.Equal("A123 B5  ", DatanormLangtext.af_MergeText("A$$$ B$$$", "1234$5$", "$"))
+        Assert.Equal("A1  B$$ C$$", DatanormLangtext.af_MergeText("A$$ B$$ C$$", "1$", "$"))
     End Sub
 
     <Fact>
