@@ -22,7 +22,7 @@ Module DatanormLangtext
         Dim ConnectionString As String = "server=" & mServer & ";user=" & mUser & ";pwd=" & mPW & ";database=" & mMySQL_DB & ";"
 
         Dim conn As New MySqlConnection(ConnectionString)
-        Dim da As New MySqlDataAdapter
+        Dim da As MySqlDataAdapter
         Dim dt As New DataTable
 
         Using cmd1 As New MySqlCommand(SQL, conn)
@@ -108,10 +108,9 @@ Module DatanormLangtext
         If LfKennz <> "" And ArtikelNr <> "" Then
             If Not String.IsNullOrEmpty(Trim(LangtextNr)) Then
                 Dim SQL As String = "SELECT * FROM Langtexte WHERE LfKennz = @LfKennz AND LangtextNr = @LangtextNr"
-                Dim dt As New DataTable
                 ' Looks up the preloaded table, not the database; quotes are doubled for the
                 ' filter literal.
-                dt = GetRowsByFilter(dt_Langtexte, "LfKennz = '" & LfKennz.Replace("'", "''") & "' AND LangtextNr = '" & LangtextNr.Replace("'", "''") & "'")
+                Dim dt As DataTable = GetRowsByFilter(dt_Langtexte, "LfKennz = '" & LfKennz.Replace("'", "''") & "' AND LangtextNr = '" & LangtextNr.Replace("'", "''") & "'")
                 If dt.Rows.Count > 0 Then
                     ' When several rows match, the last one wins.
                     For Each r As DataRow In dt.Rows
@@ -260,8 +259,7 @@ Module DatanormLangtext
                         If li Then
 
                             Dim SQL As String = "SELECT * FROM Langtexte WHERE LfKennz = @LfKennz AND LangtextNr = @LangtextNr"
-                            Dim dt As New DataTable
-                            dt = GetRowsByFilter(mdt_Langtexte, "LfKennz = '" & sLf.Replace("'", "''") & "' AND LangtextNr = '" & strLeft(sLine, li - 1).Replace("'", "''") & "'")
+                            Dim dt As DataTable = GetRowsByFilter(mdt_Langtexte, "LfKennz = '" & sLf.Replace("'", "''") & "' AND LangtextNr = '" & strLeft(sLine, li - 1).Replace("'", "''") & "'")
                             If dt.Rows.Count > 0 Then
                                 For Each r As DataRow In dt.Rows
                                     sLangtext = r("Langtext").ToString
@@ -276,8 +274,7 @@ Module DatanormLangtext
                     Case "T"
 
                         Dim SQL As String = "SELECT * FROM Langtexte WHERE LfKennz = @LfKennz AND LangtextNr = @LangtextNr"
-                        Dim dt As New DataTable
-                        dt = GetRowsByFilter(mdt_Langtexte, "LfKennz = '" & sLf.Replace("'", "''") & "' AND LangtextNr = '" & sLine.Replace("'", "''") & "'")
+                        Dim dt As DataTable = GetRowsByFilter(mdt_Langtexte, "LfKennz = '" & sLf.Replace("'", "''") & "' AND LangtextNr = '" & sLine.Replace("'", "''") & "'")
                         If dt.Rows.Count > 0 Then
                             For Each r As DataRow In dt.Rows
                                 sLangtext = r("Langtext").ToString
@@ -305,11 +302,7 @@ Module DatanormLangtext
     End Function
 
     Function getDNEinfText(sEText As String, sVars As String) As String
-        Dim sT As String
-
-        sT = af_MergeText(sEText, sVars, "$")
-
-        Return sT
+        Return af_MergeText(sEText, sVars, "$")
     End Function
 
     ''' <summary>
