@@ -22,37 +22,37 @@ End Module
 ''' </summary>
 <ServiceContract(Name:="ITransferService", Namespace:="http://tempuri.org/")>
 Public Interface ITransferServer
-    <OperationContract(Action:=TransferServer.A & "DownloadFile", ReplyAction:=TransferServer.A & "DownloadFileResponse")>
+    <OperationContract(Action:=TransferServer.ActionPrefix & "DownloadFile", ReplyAction:=TransferServer.ActionPrefix & "DownloadFileResponse")>
     Function DownloadFile(request As DownloadRequest) As RemoteFileInfo
-    <OperationContract(Action:=TransferServer.A & "DownloadFile2", ReplyAction:=TransferServer.A & "DownloadFile2Response")>
+    <OperationContract(Action:=TransferServer.ActionPrefix & "DownloadFile2", ReplyAction:=TransferServer.ActionPrefix & "DownloadFile2Response")>
     Function DownloadFile2(filename As String) As IO.Stream
-    <OperationContract(Action:=TransferServer.A & "UploadFile", ReplyAction:=TransferServer.A & "UploadFileResponse")>
+    <OperationContract(Action:=TransferServer.ActionPrefix & "UploadFile", ReplyAction:=TransferServer.ActionPrefix & "UploadFileResponse")>
     Function UploadFile(request As RemoteFileInfo) As UploadFileResponse
-    <OperationContract(Action:=TransferServer.A & "AuftragFromFirmaToServer", ReplyAction:=TransferServer.A & "AuftragFromFirmaToServerResponse")>
+    <OperationContract(Action:=TransferServer.ActionPrefix & "AuftragFromFirmaToServer", ReplyAction:=TransferServer.ActionPrefix & "AuftragFromFirmaToServerResponse")>
     Function AuftragFromFirmaToServer(request As AuftragRequest) As AuftragResponse
-    <OperationContract(Action:=TransferServer.A & "AuftragFromServerToFirma", ReplyAction:=TransferServer.A & "AuftragFromServerToFirmaResponse")>
+    <OperationContract(Action:=TransferServer.ActionPrefix & "AuftragFromServerToFirma", ReplyAction:=TransferServer.ActionPrefix & "AuftragFromServerToFirmaResponse")>
     Function AuftragFromServerToFirma(request As AuftragRequest) As AuftragResponse
-    <OperationContract(Action:=TransferServer.A & "GetAuftraegeFirma", ReplyAction:=TransferServer.A & "GetAuftraegeFirmaResponse")>
+    <OperationContract(Action:=TransferServer.ActionPrefix & "GetAuftraegeFirma", ReplyAction:=TransferServer.ActionPrefix & "GetAuftraegeFirmaResponse")>
     Function GetAuftraegeFirma(request As AuftragRequest) As Firma_AuftragsListeResponse
-    <OperationContract(Action:=TransferServer.A & "SetFirmaAuftragAbgeholtOK", ReplyAction:=TransferServer.A & "SetFirmaAuftragAbgeholtOKResponse")>
+    <OperationContract(Action:=TransferServer.ActionPrefix & "SetFirmaAuftragAbgeholtOK", ReplyAction:=TransferServer.ActionPrefix & "SetFirmaAuftragAbgeholtOKResponse")>
     Function SetFirmaAuftragAbgeholtOK(request As AuftragRequest) As AuftragResponse
-    <OperationContract(Action:=TransferServer.A & "DokumentFromFirmaToServer", ReplyAction:=TransferServer.A & "DokumentFromFirmaToServerResponse")>
+    <OperationContract(Action:=TransferServer.ActionPrefix & "DokumentFromFirmaToServer", ReplyAction:=TransferServer.ActionPrefix & "DokumentFromFirmaToServerResponse")>
     Function DokumentFromFirmaToServer(request As DokumentRequest) As DokumentResponse
-    <OperationContract(Action:=TransferServer.A & "DokumentFromServerToFirma", ReplyAction:=TransferServer.A & "DokumentFromServerToFirmaResponse")>
+    <OperationContract(Action:=TransferServer.ActionPrefix & "DokumentFromServerToFirma", ReplyAction:=TransferServer.ActionPrefix & "DokumentFromServerToFirmaResponse")>
     Function DokumentFromServerToFirma(request As DokumentRequest) As DokumentResponse
-    <OperationContract(Action:=TransferServer.A & "GetDokumenteFirma", ReplyAction:=TransferServer.A & "GetDokumenteFirmaResponse")>
+    <OperationContract(Action:=TransferServer.ActionPrefix & "GetDokumenteFirma", ReplyAction:=TransferServer.ActionPrefix & "GetDokumenteFirmaResponse")>
     Function GetDokumenteFirma(request As DokumentRequest) As Firma_DokumenteListeResponse
-    <OperationContract(Action:=TransferServer.A & "SetFirmaDokumentAbgeholtOK", ReplyAction:=TransferServer.A & "SetFirmaDokumentAbgeholtOKResponse")>
+    <OperationContract(Action:=TransferServer.ActionPrefix & "SetFirmaDokumentAbgeholtOK", ReplyAction:=TransferServer.ActionPrefix & "SetFirmaDokumentAbgeholtOKResponse")>
     Function SetFirmaDokumentAbgeholtOK(request As DokumentRequest) As DokumentResponse
-    <OperationContract(Action:=TransferServer.A & "StammFromFirmaToServer", ReplyAction:=TransferServer.A & "StammFromFirmaToServerResponse")>
+    <OperationContract(Action:=TransferServer.ActionPrefix & "StammFromFirmaToServer", ReplyAction:=TransferServer.ActionPrefix & "StammFromFirmaToServerResponse")>
     Function StammFromFirmaToServer(request As StammRequest) As StammResponse
-    <OperationContract(Action:=TransferServer.A & "StatusFromFirmaToServer", ReplyAction:=TransferServer.A & "StatusFromFirmaToServerResponse")>
+    <OperationContract(Action:=TransferServer.ActionPrefix & "StatusFromFirmaToServer", ReplyAction:=TransferServer.ActionPrefix & "StatusFromFirmaToServerResponse")>
     Function StatusFromFirmaToServer(request As StatusRequest) As StatusResponse
-    <OperationContract(Action:=TransferServer.A & "SetNewAuftragNrFromFirma", ReplyAction:=TransferServer.A & "SetNewAuftragNrFromFirmaResponse")>
+    <OperationContract(Action:=TransferServer.ActionPrefix & "SetNewAuftragNrFromFirma", ReplyAction:=TransferServer.ActionPrefix & "SetNewAuftragNrFromFirmaResponse")>
     Function SetNewAuftragNrFromFirma(request As AuftragNrChangeRequest) As AuftragNrChangeResponse
-    <OperationContract(Action:=TransferServer.A & "SetEinstData", ReplyAction:=TransferServer.A & "SetEinstDataResponse")>
+    <OperationContract(Action:=TransferServer.ActionPrefix & "SetEinstData", ReplyAction:=TransferServer.ActionPrefix & "SetEinstDataResponse")>
     Function SetEinstData(request As EinstRequest) As EinstResponse
-    <OperationContract(Action:=TransferServer.A & "GetAnzLiz", ReplyAction:=TransferServer.A & "GetAnzLizResponse")>
+    <OperationContract(Action:=TransferServer.ActionPrefix & "GetAnzLiz", ReplyAction:=TransferServer.ActionPrefix & "GetAnzLizResponse")>
     Function GetAnzLiz(request As LizRequest) As LizResponse
 End Interface
 
@@ -60,7 +60,7 @@ End Interface
 Public Class TransferServer
     Implements ITransferServer
 
-    Public Const A As String = "http://tempuri.org/ITransferService/"
+    Public Const ActionPrefix As String = "http://tempuri.org/ITransferService/"
     Private Const KeineFirma As String = "FirmaNr fehlt"
 
     ''' <summary>An order (DateiNr Nothing) or a document of an order.</summary>
